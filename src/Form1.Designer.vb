@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -1574,6 +1575,7 @@ Partial Class Form1
         '
         Me.txtWord.ForeColor = System.Drawing.Color.Black
         Me.txtWord.Location = New System.Drawing.Point(15, 34)
+        Me.txtWord.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.txtWord.Name = "txtWord"
         Me.txtWord.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtWord.Size = New System.Drawing.Size(171, 30)
@@ -1629,4 +1631,113 @@ Partial Class Form1
         Me.ResumeLayout(False)
 
     End Sub
+
+    Friend WithEvents gbxWords As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl01 As System.Windows.Forms.Label
+    Friend WithEvents lbl02 As System.Windows.Forms.Label
+    Friend WithEvents lbl03 As System.Windows.Forms.Label
+    Friend WithEvents lbl04 As System.Windows.Forms.Label
+    Friend WithEvents lbl05 As System.Windows.Forms.Label
+    Friend WithEvents lbl06 As System.Windows.Forms.Label
+    Friend WithEvents lbl07 As System.Windows.Forms.Label
+    Friend WithEvents lbl08 As System.Windows.Forms.Label
+    Friend WithEvents lbl09 As System.Windows.Forms.Label
+    Friend WithEvents lbl10 As System.Windows.Forms.Label
+    Friend WithEvents lbl11 As System.Windows.Forms.Label
+    Friend WithEvents lbl12 As System.Windows.Forms.Label
+    Friend WithEvents lbl13 As System.Windows.Forms.Label
+    Friend WithEvents lbl14 As System.Windows.Forms.Label
+    Friend WithEvents lbl15 As System.Windows.Forms.Label
+    Friend WithEvents lbl16 As System.Windows.Forms.Label
+    Friend WithEvents lbl17 As System.Windows.Forms.Label
+    Friend WithEvents lbl18 As System.Windows.Forms.Label
+    Friend WithEvents lbl19 As System.Windows.Forms.Label
+    Friend WithEvents lbl20 As System.Windows.Forms.Label
+    Friend WithEvents lbl21 As System.Windows.Forms.Label
+    Friend WithEvents lbl22 As System.Windows.Forms.Label
+    Friend WithEvents lbl23 As System.Windows.Forms.Label
+    Friend WithEvents lbl24 As System.Windows.Forms.Label
+    Friend WithEvents lbl25 As System.Windows.Forms.Label
+    Friend WithEvents lbl26 As System.Windows.Forms.Label
+    Friend WithEvents lbl27 As System.Windows.Forms.Label
+    Friend WithEvents lbl28 As System.Windows.Forms.Label
+    Friend WithEvents lbl29 As System.Windows.Forms.Label
+    Friend WithEvents lbl30 As System.Windows.Forms.Label
+    Friend WithEvents lbl31 As System.Windows.Forms.Label
+    Friend WithEvents lbl32 As System.Windows.Forms.Label
+    Friend WithEvents lbl33 As System.Windows.Forms.Label
+    Friend WithEvents lbl34 As System.Windows.Forms.Label
+    Friend WithEvents lbl35 As System.Windows.Forms.Label
+    Friend WithEvents lbl36 As System.Windows.Forms.Label
+    Friend WithEvents lbl37 As System.Windows.Forms.Label
+    Friend WithEvents lbl38 As System.Windows.Forms.Label
+    Friend WithEvents lbl39 As System.Windows.Forms.Label
+    Friend WithEvents lbl40 As System.Windows.Forms.Label
+    Friend WithEvents lbl41 As System.Windows.Forms.Label
+    Friend WithEvents lbl42 As System.Windows.Forms.Label
+    Friend WithEvents lbl43 As System.Windows.Forms.Label
+    Friend WithEvents lbl44 As System.Windows.Forms.Label
+    Friend WithEvents lbl45 As System.Windows.Forms.Label
+    Friend WithEvents lbl46 As System.Windows.Forms.Label
+    Friend WithEvents lbl47 As System.Windows.Forms.Label
+    Friend WithEvents lbl48 As System.Windows.Forms.Label
+    Friend WithEvents lbl49 As System.Windows.Forms.Label
+    Friend WithEvents lbl50 As System.Windows.Forms.Label
+    Friend WithEvents lbl51 As System.Windows.Forms.Label
+    Friend WithEvents lbl52 As System.Windows.Forms.Label
+    Friend WithEvents lbl53 As System.Windows.Forms.Label
+    Friend WithEvents lbl54 As System.Windows.Forms.Label
+    Friend WithEvents lbl55 As System.Windows.Forms.Label
+    Friend WithEvents lbl56 As System.Windows.Forms.Label
+    Friend WithEvents lbl57 As System.Windows.Forms.Label
+    Friend WithEvents lbl58 As System.Windows.Forms.Label
+    Friend WithEvents lbl59 As System.Windows.Forms.Label
+    Friend WithEvents lbl60 As System.Windows.Forms.Label
+    Friend WithEvents lbl61 As System.Windows.Forms.Label
+    Friend WithEvents lbl62 As System.Windows.Forms.Label
+    Friend WithEvents lbl63 As System.Windows.Forms.Label
+    Friend WithEvents lbl64 As System.Windows.Forms.Label
+    Friend WithEvents lbl65 As System.Windows.Forms.Label
+    Friend WithEvents lbl66 As System.Windows.Forms.Label
+    Friend WithEvents lbl67 As System.Windows.Forms.Label
+    Friend WithEvents lbl68 As System.Windows.Forms.Label
+    Friend WithEvents lbl69 As System.Windows.Forms.Label
+    Friend WithEvents lbl70 As System.Windows.Forms.Label
+    Friend WithEvents lbl71 As System.Windows.Forms.Label
+    Friend WithEvents lbl72 As System.Windows.Forms.Label
+    Friend WithEvents lbl73 As System.Windows.Forms.Label
+    Friend WithEvents lbl74 As System.Windows.Forms.Label
+    Friend WithEvents lbl75 As System.Windows.Forms.Label
+    Friend WithEvents lbl76 As System.Windows.Forms.Label
+    Friend WithEvents lbl77 As System.Windows.Forms.Label
+    Friend WithEvents lbl78 As System.Windows.Forms.Label
+    Friend WithEvents lbl79 As System.Windows.Forms.Label
+    Friend WithEvents lbl80 As System.Windows.Forms.Label
+    Friend WithEvents lbl81 As System.Windows.Forms.Label
+    Friend WithEvents lbl82 As System.Windows.Forms.Label
+    Friend WithEvents lbl83 As System.Windows.Forms.Label
+    Friend WithEvents lbl84 As System.Windows.Forms.Label
+    Friend WithEvents lbl85 As System.Windows.Forms.Label
+    Friend WithEvents lbl86 As System.Windows.Forms.Label
+    Friend WithEvents lbl87 As System.Windows.Forms.Label
+    Friend WithEvents lbl88 As System.Windows.Forms.Label
+    Friend WithEvents lbl89 As System.Windows.Forms.Label
+    Friend WithEvents lbl90 As System.Windows.Forms.Label
+    Friend WithEvents lbl91 As System.Windows.Forms.Label
+    Friend WithEvents lbl92 As System.Windows.Forms.Label
+    Friend WithEvents lbl93 As System.Windows.Forms.Label
+    Friend WithEvents lbl94 As System.Windows.Forms.Label
+    Friend WithEvents lbl95 As System.Windows.Forms.Label
+    Friend WithEvents lbl96 As System.Windows.Forms.Label
+    Friend WithEvents lbl97 As System.Windows.Forms.Label
+    Friend WithEvents lbl98 As System.Windows.Forms.Label
+    Friend WithEvents lbl99 As System.Windows.Forms.Label
+    Friend WithEvents lbl100 As System.Windows.Forms.Label
+    Friend WithEvents gbxActions As System.Windows.Forms.GroupBox
+    Friend WithEvents txtWord As System.Windows.Forms.TextBox
+    Friend WithEvents btnStart As System.Windows.Forms.Button
+    Friend WithEvents btnSecond As System.Windows.Forms.Button
+    Friend WithEvents btnClues As System.Windows.Forms.Button
+    Friend WithEvents btnAnswers As System.Windows.Forms.Button
+    Friend WithEvents btnEnd As System.Windows.Forms.Button
 End Class

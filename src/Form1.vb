@@ -1,6 +1,34 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' The stored words, in capitals. Entries 1 to 169 are drawn; index 0 is never picked, so it
+    ' holds an empty string. Every letter from A to Z starts at least one word.
+    Dim a() As String = {"", _
+        "ACTOR", "ANCHOR", "ANIMAL", "ANSWER", "APPLE", "ARROW", "AUTUMN", "BANANA", "BASKET", "BIRD", _
+        "BOTTLE", "BREAD", "BRIDGE", "BUTTER", "CANDLE", "CARPET", "CARROT", "CASTLE", "CHEESE", "CIRCLE", _
+        "CLOUD", "COFFEE", "DANCE", "DESERT", "DINNER", "DOCTOR", "DOLPHIN", "DRAGON", "DREAM", "DUCK", _
+        "EAGLE", "EARTH", "ELEPHANT", "EMERALD", "ENERGY", "ENGINE", "EVENING", "FAMILY", "FARMER", "FEATHER", _
+        "FINGER", "FLOWER", "FOREST", "FRIEND", "GARAGE", "GARDEN", "GHOST", "GIANT", "GOLDEN", "GRAPE", _
+        "GUITAR", "HAMMER", "HARBOUR", "HEART", "HELMET", "HOLIDAY", "HONEY", "HORSE", "HOUSE", "IGLOO", _
+        "INK", "INSECT", "INVENTOR", "IRON", "ISLAND", "JACKET", "JELLY", "JEWEL", "JOURNEY", "JUICE", _
+        "JUNGLE", "KETTLE", "KEY", "KING", "KITCHEN", "KITTEN", "KNIGHT", "LADDER", "LANTERN", "LEMON", _
+        "LETTER", "LIBRARY", "LION", "LIZARD", "MAGNET", "MARKET", "MEADOW", "MIRROR", "MONKEY", "MORNING", _
+        "MOUNTAIN", "MUSIC", "NAPKIN", "NATURE", "NEEDLE", "NEST", "NIGHT", "NUMBER", "OCEAN", "OFFICE", _
+        "ONION", "ORANGE", "OWL", "OYSTER", "PARROT", "PENCIL", "PEPPER", "PICTURE", "PILLOW", "PLANET", _
+        "POCKET", "PUZZLE", "QUARTER", "QUEEN", "QUESTION", "QUIET", "QUILT", "RABBIT", "RAINBOW", "RIBBON", _
+        "RIVER", "ROBOT", "ROCKET", "ROOSTER", "SANDWICH", "SCHOOL", "SHADOW", "SILVER", "SPIDER", "SPOON", _
+        "STAR", "SUMMER", "SUNSHINE", "TABLE", "TEACHER", "THUNDER", "TIGER", "TOMATO", "TRAIN", "TURTLE", _
+        "UMBRELLA", "UNCLE", "UNICORN", "UNIFORM", "UNIVERSE", "VALLEY", "VEGETABLE", "VELVET", "VILLAGE", "VIOLIN", _
+        "VOLCANO", "WAGON", "WALNUT", "WATER", "WHISTLE", "WINDOW", "WINTER", "WIZARD", "XRAY", "XYLOPHONE", _
+        "YACHT", "YEAR", "YELLOW", "YOGURT", "YOUTH", "ZEBRA", "ZERO", "ZIPPER", "ZOO"}
+    ' The index of the word last drawn by btnStart_Click.
+    Dim R As Integer
+
+    ' Seeds Rnd, so that each run draws a different board for the same word.
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Randomize()
+    End Sub
+
     ''' <summary>
     ''' Builds the board. The typed letters go down the first column, each row is filled from a
     ''' random stored word with the same first letter, and empty cells are restyled afterwards. Row
