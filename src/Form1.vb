@@ -605,4 +605,131 @@ Partial Public Class Form1
             End If
         End If
     End Sub
+
+    ' Reveals the second letter of every row. Empty cells hold no text and stay invisible.
+    Private Sub btnSecond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSecond.Click
+        lbl02.ForeColor = Color.Yellow
+        lbl12.ForeColor = Color.Yellow
+        lbl22.ForeColor = Color.Yellow
+        lbl32.ForeColor = Color.Yellow
+        lbl42.ForeColor = Color.Yellow
+        lbl52.ForeColor = Color.Yellow
+        lbl62.ForeColor = Color.Yellow
+        lbl72.ForeColor = Color.Yellow
+        lbl82.ForeColor = Color.Yellow
+        lbl92.ForeColor = Color.Yellow
+    End Sub
+
+    ' Reveals the clue words, letters 2 to 10 of every row.
+    Private Sub btnClues_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClues.Click
+        lbl02.ForeColor = Color.Yellow
+        lbl03.ForeColor = Color.Yellow
+        lbl04.ForeColor = Color.Yellow
+        lbl05.ForeColor = Color.Yellow
+        lbl06.ForeColor = Color.Yellow
+        lbl07.ForeColor = Color.Yellow
+        lbl08.ForeColor = Color.Yellow
+        lbl09.ForeColor = Color.Yellow
+        lbl10.ForeColor = Color.Yellow
+        lbl12.ForeColor = Color.Yellow
+        lbl13.ForeColor = Color.Yellow
+        lbl14.ForeColor = Color.Yellow
+        lbl15.ForeColor = Color.Yellow
+        lbl16.ForeColor = Color.Yellow
+        lbl17.ForeColor = Color.Yellow
+        lbl18.ForeColor = Color.Yellow
+        lbl19.ForeColor = Color.Yellow
+        lbl20.ForeColor = Color.Yellow
+        lbl22.ForeColor = Color.Yellow
+        lbl23.ForeColor = Color.Yellow
+        lbl24.ForeColor = Color.Yellow
+        lbl25.ForeColor = Color.Yellow
+        lbl26.ForeColor = Color.Yellow
+        lbl27.ForeColor = Color.Yellow
+        lbl28.ForeColor = Color.Yellow
+        lbl29.ForeColor = Color.Yellow
+        lbl30.ForeColor = Color.Yellow
+        lbl32.ForeColor = Color.Yellow
+        lbl33.ForeColor = Color.Yellow
+        lbl34.ForeColor = Color.Yellow
+        lbl35.ForeColor = Color.Yellow
+        lbl36.ForeColor = Color.Yellow
+        lbl37.ForeColor = Color.Yellow
+        lbl38.ForeColor = Color.Yellow
+        lbl39.ForeColor = Color.Yellow
+        lbl40.ForeColor = Color.Yellow
+        lbl42.ForeColor = Color.Yellow
+        lbl43.ForeColor = Color.Yellow
+        lbl44.ForeColor = Color.Yellow
+        lbl45.ForeColor = Color.Yellow
+        lbl46.ForeColor = Color.Yellow
+        lbl47.ForeColor = Color.Yellow
+        lbl48.ForeColor = Color.Yellow
+        lbl49.ForeColor = Color.Yellow
+        lbl50.ForeColor = Color.Yellow
+        lbl52.ForeColor = Color.Yellow
+        lbl53.ForeColor = Color.Yellow
+        lbl54.ForeColor = Color.Yellow
+        lbl55.ForeColor = Color.Yellow
+        lbl56.ForeColor = Color.Yellow
+        lbl57.ForeColor = Color.Yellow
+        lbl58.ForeColor = Color.Yellow
+        lbl59.ForeColor = Color.Yellow
+        lbl60.ForeColor = Color.Yellow
+        lbl62.ForeColor = Color.Yellow
+        lbl63.ForeColor = Color.Yellow
+        lbl64.ForeColor = Color.Yellow
+        lbl65.ForeColor = Color.Yellow
+        lbl66.ForeColor = Color.Yellow
+        lbl67.ForeColor = Color.Yellow
+        lbl68.ForeColor = Color.Yellow
+        lbl69.ForeColor = Color.Yellow
+        lbl70.ForeColor = Color.Yellow
+        lbl72.ForeColor = Color.Yellow
+        lbl73.ForeColor = Color.Yellow
+        lbl74.ForeColor = Color.Yellow
+        lbl75.ForeColor = Color.Yellow
+        lbl76.ForeColor = Color.Yellow
+        lbl77.ForeColor = Color.Yellow
+        lbl78.ForeColor = Color.Yellow
+        lbl79.ForeColor = Color.Yellow
+        lbl80.ForeColor = Color.Yellow
+        lbl82.ForeColor = Color.Yellow
+        lbl83.ForeColor = Color.Yellow
+        lbl84.ForeColor = Color.Yellow
+        lbl85.ForeColor = Color.Yellow
+        lbl86.ForeColor = Color.Yellow
+        lbl87.ForeColor = Color.Yellow
+        lbl88.ForeColor = Color.Yellow
+        lbl89.ForeColor = Color.Yellow
+        lbl90.ForeColor = Color.Yellow
+        lbl92.ForeColor = Color.Yellow
+        lbl93.ForeColor = Color.Yellow
+        lbl94.ForeColor = Color.Yellow
+        lbl95.ForeColor = Color.Yellow
+        lbl96.ForeColor = Color.Yellow
+        lbl97.ForeColor = Color.Yellow
+        lbl98.ForeColor = Color.Yellow
+        lbl99.ForeColor = Color.Yellow
+        lbl100.ForeColor = Color.Yellow
+    End Sub
+
+    ' Reveals the hidden word down the first column.
+    Private Sub btnAnswers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnswers.Click
+        lbl01.ForeColor = Color.Yellow
+        lbl11.ForeColor = Color.Yellow
+        lbl21.ForeColor = Color.Yellow
+        lbl31.ForeColor = Color.Yellow
+        lbl41.ForeColor = Color.Yellow
+        lbl51.ForeColor = Color.Yellow
+        lbl61.ForeColor = Color.Yellow
+        lbl71.ForeColor = Color.Yellow
+        lbl81.ForeColor = Color.Yellow
+        lbl91.ForeColor = Color.Yellow
+    End Sub
+
+    ' Closing the form ends the program.
+    Private Sub btnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnd.Click
+        Me.Close()
+    End Sub
 End Class
