@@ -878,7 +878,7 @@ Partial Class Form1
         Me.lbl51.Name = "lbl51"
         Me.lbl51.Size = New System.Drawing.Size(57, 57)
         Me.lbl51.TabIndex = 50
-        Me.lbl51.Tag = "52"
+        Me.lbl51.Tag = "51"
         Me.lbl51.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl50

@@ -37,9 +37,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         ' Rejects an empty entry and anything over ten characters, because there are only ten
-        ' rows. Spaces and other non-letters count toward the ten and are placed like letters.
-        If txtWord.Text = "" Or Len(txtWord.Text) > 10 Then
-            MsgBox("Please enter a word of 10 characters or less", , "Invalid text entry")
+        ' rows, and anything but the letters A to Z, as only they start a stored word. Small
+        ' letters are turned into capitals first.
+        txtWord.Text = UCase(txtWord.Text)
+        If txtWord.Text = "" Or Len(txtWord.Text) > 10 Or txtWord.Text Like "*[!A-Z]*" Then
+            MsgBox("Please enter a word of 10 letters or less", , "Invalid text entry")
             txtWord.Text = ""
             txtWord.Focus()
         Else
@@ -88,7 +90,7 @@ Partial Public Class Form1
                     ' An empty second cell means no matching word has landed in row 1 yet, so the
                     ' outer loop starts over with a fresh draw. The loop ends only when a draw
                     ' hits a stored word that starts with this row's letter and has at least two
-                    ' letters. A typed letter with no such word keeps it going without end.
+                    ' letters. The check at the top lets through only letters that have such a word.
                     If lbl02.Text = "" Then Continue Do
                 End If
                 ' Rows 2, 3 and 4 each have their own loop, so Continue Do inside repeats only

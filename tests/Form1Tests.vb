@@ -20,7 +20,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartBuildsOneRowPerLetter()
-        Dim f As Form1 = Started("CAT")
+        ' Small letters are put in as capitals.
+        Dim f As Form1 = Started("cat")
+        Assert.Equal("CAT", f.txtWord.Text)
         For row As Integer = 1 To 10
             If row <= 3 Then
                 Assert.Equal(Mid("CAT", row, 1), Cell(f, row, 1).Text)
@@ -43,7 +45,8 @@ Public Class Form1Tests
     <Theory>
     <InlineData("")>
     <InlineData("ABCDEFGHIJK")>
-    Public Sub StartRefusesAnEmptyOrLongEntry(ByVal word As String)
+    <InlineData("CAT 2")>
+    Public Sub StartRefusesAnEmptyLongOrNonLetterEntry(ByVal word As String)
         Dim f As New Form1
         f.Show()
         f.txtWord.Text = word
