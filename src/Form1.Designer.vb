@@ -1575,7 +1575,6 @@ Partial Class Form1
         '
         Me.txtWord.ForeColor = System.Drawing.Color.Black
         Me.txtWord.Location = New System.Drawing.Point(15, 34)
-        Me.txtWord.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.txtWord.Name = "txtWord"
         Me.txtWord.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtWord.Size = New System.Drawing.Size(171, 30)
