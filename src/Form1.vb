@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     ' The stored words, in capitals. Entries 1 to 169 are drawn; index 0 is never picked, so it
     ' holds an empty string. Every letter from A to Z starts at least one word.
-    Dim a() As String = {"", _
+    Dim words() As String = {"", _
         "ACTOR", "ANCHOR", "ANIMAL", "ANSWER", "APPLE", "ARROW", "AUTUMN", "BANANA", "BASKET", "BIRD", _
         "BOTTLE", "BREAD", "BRIDGE", "BUTTER", "CANDLE", "CARPET", "CARROT", "CASTLE", "CHEESE", "CIRCLE", _
         "CLOUD", "COFFEE", "DANCE", "DESERT", "DINNER", "DOCTOR", "DOLPHIN", "DRAGON", "DREAM", "DUCK", _
@@ -22,7 +22,7 @@ Partial Public Class Form1
         "VOLCANO", "WAGON", "WALNUT", "WATER", "WHISTLE", "WINDOW", "WINTER", "WIZARD", "XRAY", "XYLOPHONE", _
         "YACHT", "YEAR", "YELLOW", "YOGURT", "YOUTH", "ZEBRA", "ZERO", "ZIPPER", "ZOO"}
     ' The index of the word last drawn by btnStart_Click.
-    Dim R As Integer
+    Dim wordIndex As Integer
 
     ' Seeds Rnd, so that each run draws a different board for the same word.
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -66,26 +66,26 @@ Partial Public Class Form1
                 ' Always true after the check at the top, since the word has at least one
                 ' character.
                 If Mid(txtWord.Text, 1, 1) <> "" Then
-                    ' Rnd returns a value from 0 up to but not including 1, so R runs from 1 to
-                    ' 169 inclusive. For example, 0.5 gives Int(85.5) = 85. Index 0 of a is never
-                    ' picked, and a must hold entries 1 to 169.
-                    R = CInt(Int((169 * Rnd()) + 1))
+                    ' Rnd returns a value from 0 up to but not including 1, so wordIndex runs from
+                    ' 1 to 169 inclusive. For example, 0.5 gives Int(85.5) = 85. Index 0 of words
+                    ' is never picked, and words must hold entries 1 to 169.
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
                     ' Compares the row's typed letter with the first letter of the drawn word. A
                     ' miss leaves the row unchanged and leads to another draw.
-                    If Mid(lbl01.Text, 1, 1) = Mid(a(R), 1, 1) Then
+                    If Mid(lbl01.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
                         ' All nine cells are written on every match. Mid returns an empty string
                         ' past the end of a word, so a shorter word clears letters left by a
                         ' longer one drawn earlier. A word longer than ten letters shows only its
                         ' first ten.
-                        lbl02.Text = Mid(a(R), 2, 1)
-                        lbl03.Text = Mid(a(R), 3, 1)
-                        lbl04.Text = Mid(a(R), 4, 1)
-                        lbl05.Text = Mid(a(R), 5, 1)
-                        lbl06.Text = Mid(a(R), 6, 1)
-                        lbl07.Text = Mid(a(R), 7, 1)
-                        lbl08.Text = Mid(a(R), 8, 1)
-                        lbl09.Text = Mid(a(R), 9, 1)
-                        lbl10.Text = Mid(a(R), 10, 1)
+                        lbl02.Text = Mid(words(wordIndex), 2, 1)
+                        lbl03.Text = Mid(words(wordIndex), 3, 1)
+                        lbl04.Text = Mid(words(wordIndex), 4, 1)
+                        lbl05.Text = Mid(words(wordIndex), 5, 1)
+                        lbl06.Text = Mid(words(wordIndex), 6, 1)
+                        lbl07.Text = Mid(words(wordIndex), 7, 1)
+                        lbl08.Text = Mid(words(wordIndex), 8, 1)
+                        lbl09.Text = Mid(words(wordIndex), 9, 1)
+                        lbl10.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     ' An empty second cell means no matching word has landed in row 1 yet, so the
                     ' outer loop starts over with a fresh draw. The loop ends only when a draw
@@ -98,17 +98,17 @@ Partial Public Class Form1
                 ' sends the outer loop back to row 1.
                 Do
                     If Mid(txtWord.Text, 2, 1) <> "" Then
-                        R = CInt(Int((169 * Rnd()) + 1))
-                        If Mid(lbl11.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                            lbl12.Text = Mid(a(R), 2, 1)
-                            lbl13.Text = Mid(a(R), 3, 1)
-                            lbl14.Text = Mid(a(R), 4, 1)
-                            lbl15.Text = Mid(a(R), 5, 1)
-                            lbl16.Text = Mid(a(R), 6, 1)
-                            lbl17.Text = Mid(a(R), 7, 1)
-                            lbl18.Text = Mid(a(R), 8, 1)
-                            lbl19.Text = Mid(a(R), 9, 1)
-                            lbl20.Text = Mid(a(R), 10, 1)
+                        wordIndex = CInt(Int((169 * Rnd()) + 1))
+                        If Mid(lbl11.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                            lbl12.Text = Mid(words(wordIndex), 2, 1)
+                            lbl13.Text = Mid(words(wordIndex), 3, 1)
+                            lbl14.Text = Mid(words(wordIndex), 4, 1)
+                            lbl15.Text = Mid(words(wordIndex), 5, 1)
+                            lbl16.Text = Mid(words(wordIndex), 6, 1)
+                            lbl17.Text = Mid(words(wordIndex), 7, 1)
+                            lbl18.Text = Mid(words(wordIndex), 8, 1)
+                            lbl19.Text = Mid(words(wordIndex), 9, 1)
+                            lbl20.Text = Mid(words(wordIndex), 10, 1)
                         End If
                         If lbl12.Text = "" Then Continue Do
                     End If
@@ -116,17 +116,17 @@ Partial Public Class Form1
                 Loop
                 Do
                     If Mid(txtWord.Text, 3, 1) <> "" Then
-                        R = CInt(Int((169 * Rnd()) + 1))
-                        If Mid(lbl21.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                            lbl22.Text = Mid(a(R), 2, 1)
-                            lbl23.Text = Mid(a(R), 3, 1)
-                            lbl24.Text = Mid(a(R), 4, 1)
-                            lbl25.Text = Mid(a(R), 5, 1)
-                            lbl26.Text = Mid(a(R), 6, 1)
-                            lbl27.Text = Mid(a(R), 7, 1)
-                            lbl28.Text = Mid(a(R), 8, 1)
-                            lbl29.Text = Mid(a(R), 9, 1)
-                            lbl30.Text = Mid(a(R), 10, 1)
+                        wordIndex = CInt(Int((169 * Rnd()) + 1))
+                        If Mid(lbl21.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                            lbl22.Text = Mid(words(wordIndex), 2, 1)
+                            lbl23.Text = Mid(words(wordIndex), 3, 1)
+                            lbl24.Text = Mid(words(wordIndex), 4, 1)
+                            lbl25.Text = Mid(words(wordIndex), 5, 1)
+                            lbl26.Text = Mid(words(wordIndex), 6, 1)
+                            lbl27.Text = Mid(words(wordIndex), 7, 1)
+                            lbl28.Text = Mid(words(wordIndex), 8, 1)
+                            lbl29.Text = Mid(words(wordIndex), 9, 1)
+                            lbl30.Text = Mid(words(wordIndex), 10, 1)
                         End If
                         If lbl22.Text = "" Then Continue Do
                     End If
@@ -134,17 +134,17 @@ Partial Public Class Form1
                 Loop
                 Do
                     If Mid(txtWord.Text, 4, 1) <> "" Then
-                        R = CInt(Int((169 * Rnd()) + 1))
-                        If Mid(lbl31.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                            lbl32.Text = Mid(a(R), 2, 1)
-                            lbl33.Text = Mid(a(R), 3, 1)
-                            lbl34.Text = Mid(a(R), 4, 1)
-                            lbl35.Text = Mid(a(R), 5, 1)
-                            lbl36.Text = Mid(a(R), 6, 1)
-                            lbl37.Text = Mid(a(R), 7, 1)
-                            lbl38.Text = Mid(a(R), 8, 1)
-                            lbl39.Text = Mid(a(R), 9, 1)
-                            lbl40.Text = Mid(a(R), 10, 1)
+                        wordIndex = CInt(Int((169 * Rnd()) + 1))
+                        If Mid(lbl31.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                            lbl32.Text = Mid(words(wordIndex), 2, 1)
+                            lbl33.Text = Mid(words(wordIndex), 3, 1)
+                            lbl34.Text = Mid(words(wordIndex), 4, 1)
+                            lbl35.Text = Mid(words(wordIndex), 5, 1)
+                            lbl36.Text = Mid(words(wordIndex), 6, 1)
+                            lbl37.Text = Mid(words(wordIndex), 7, 1)
+                            lbl38.Text = Mid(words(wordIndex), 8, 1)
+                            lbl39.Text = Mid(words(wordIndex), 9, 1)
+                            lbl40.Text = Mid(words(wordIndex), 10, 1)
                         End If
                         If lbl32.Text = "" Then Continue Do
                     End If
@@ -154,17 +154,17 @@ Partial Public Class Form1
                 ' in the outer loop that starts above row 1, so its Continue Do restarts from row
                 ' 1 and its Exit Do ends the outer loop.
                 If Mid(txtWord.Text, 5, 1) <> "" Then
-                    R = CInt(Int((169 * Rnd()) + 1))
-                    If Mid(lbl41.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                        lbl42.Text = Mid(a(R), 2, 1)
-                        lbl43.Text = Mid(a(R), 3, 1)
-                        lbl44.Text = Mid(a(R), 4, 1)
-                        lbl45.Text = Mid(a(R), 5, 1)
-                        lbl46.Text = Mid(a(R), 6, 1)
-                        lbl47.Text = Mid(a(R), 7, 1)
-                        lbl48.Text = Mid(a(R), 8, 1)
-                        lbl49.Text = Mid(a(R), 9, 1)
-                        lbl50.Text = Mid(a(R), 10, 1)
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
+                    If Mid(lbl41.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                        lbl42.Text = Mid(words(wordIndex), 2, 1)
+                        lbl43.Text = Mid(words(wordIndex), 3, 1)
+                        lbl44.Text = Mid(words(wordIndex), 4, 1)
+                        lbl45.Text = Mid(words(wordIndex), 5, 1)
+                        lbl46.Text = Mid(words(wordIndex), 6, 1)
+                        lbl47.Text = Mid(words(wordIndex), 7, 1)
+                        lbl48.Text = Mid(words(wordIndex), 8, 1)
+                        lbl49.Text = Mid(words(wordIndex), 9, 1)
+                        lbl50.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     ' A miss on row 5 repeats the whole pass over rows 1 to 5. Rows 1 to 4 already
                     ' hold text, so each makes one more draw and replaces its word on a match
@@ -179,17 +179,17 @@ Partial Public Class Form1
             Loop
             Do
                 If Mid(txtWord.Text, 6, 1) <> "" Then
-                    R = CInt(Int((169 * Rnd()) + 1))
-                    If Mid(lbl51.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                        lbl52.Text = Mid(a(R), 2, 1)
-                        lbl53.Text = Mid(a(R), 3, 1)
-                        lbl54.Text = Mid(a(R), 4, 1)
-                        lbl55.Text = Mid(a(R), 5, 1)
-                        lbl56.Text = Mid(a(R), 6, 1)
-                        lbl57.Text = Mid(a(R), 7, 1)
-                        lbl58.Text = Mid(a(R), 8, 1)
-                        lbl59.Text = Mid(a(R), 9, 1)
-                        lbl60.Text = Mid(a(R), 10, 1)
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
+                    If Mid(lbl51.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                        lbl52.Text = Mid(words(wordIndex), 2, 1)
+                        lbl53.Text = Mid(words(wordIndex), 3, 1)
+                        lbl54.Text = Mid(words(wordIndex), 4, 1)
+                        lbl55.Text = Mid(words(wordIndex), 5, 1)
+                        lbl56.Text = Mid(words(wordIndex), 6, 1)
+                        lbl57.Text = Mid(words(wordIndex), 7, 1)
+                        lbl58.Text = Mid(words(wordIndex), 8, 1)
+                        lbl59.Text = Mid(words(wordIndex), 9, 1)
+                        lbl60.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     If lbl52.Text = "" Then Continue Do
                 End If
@@ -197,17 +197,17 @@ Partial Public Class Form1
             Loop
             Do
                 If Mid(txtWord.Text, 7, 1) <> "" Then
-                    R = CInt(Int((169 * Rnd()) + 1))
-                    If Mid(lbl61.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                        lbl62.Text = Mid(a(R), 2, 1)
-                        lbl63.Text = Mid(a(R), 3, 1)
-                        lbl64.Text = Mid(a(R), 4, 1)
-                        lbl65.Text = Mid(a(R), 5, 1)
-                        lbl66.Text = Mid(a(R), 6, 1)
-                        lbl67.Text = Mid(a(R), 7, 1)
-                        lbl68.Text = Mid(a(R), 8, 1)
-                        lbl69.Text = Mid(a(R), 9, 1)
-                        lbl70.Text = Mid(a(R), 10, 1)
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
+                    If Mid(lbl61.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                        lbl62.Text = Mid(words(wordIndex), 2, 1)
+                        lbl63.Text = Mid(words(wordIndex), 3, 1)
+                        lbl64.Text = Mid(words(wordIndex), 4, 1)
+                        lbl65.Text = Mid(words(wordIndex), 5, 1)
+                        lbl66.Text = Mid(words(wordIndex), 6, 1)
+                        lbl67.Text = Mid(words(wordIndex), 7, 1)
+                        lbl68.Text = Mid(words(wordIndex), 8, 1)
+                        lbl69.Text = Mid(words(wordIndex), 9, 1)
+                        lbl70.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     If lbl62.Text = "" Then Continue Do
                 End If
@@ -215,17 +215,17 @@ Partial Public Class Form1
             Loop
             Do
                 If Mid(txtWord.Text, 8, 1) <> "" Then
-                    R = CInt(Int((169 * Rnd()) + 1))
-                    If Mid(lbl71.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                        lbl72.Text = Mid(a(R), 2, 1)
-                        lbl73.Text = Mid(a(R), 3, 1)
-                        lbl74.Text = Mid(a(R), 4, 1)
-                        lbl75.Text = Mid(a(R), 5, 1)
-                        lbl76.Text = Mid(a(R), 6, 1)
-                        lbl77.Text = Mid(a(R), 7, 1)
-                        lbl78.Text = Mid(a(R), 8, 1)
-                        lbl79.Text = Mid(a(R), 9, 1)
-                        lbl80.Text = Mid(a(R), 10, 1)
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
+                    If Mid(lbl71.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                        lbl72.Text = Mid(words(wordIndex), 2, 1)
+                        lbl73.Text = Mid(words(wordIndex), 3, 1)
+                        lbl74.Text = Mid(words(wordIndex), 4, 1)
+                        lbl75.Text = Mid(words(wordIndex), 5, 1)
+                        lbl76.Text = Mid(words(wordIndex), 6, 1)
+                        lbl77.Text = Mid(words(wordIndex), 7, 1)
+                        lbl78.Text = Mid(words(wordIndex), 8, 1)
+                        lbl79.Text = Mid(words(wordIndex), 9, 1)
+                        lbl80.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     If lbl72.Text = "" Then Continue Do
                 End If
@@ -233,17 +233,17 @@ Partial Public Class Form1
             Loop
             Do
                 If Mid(txtWord.Text, 9, 1) <> "" Then
-                    R = CInt(Int((169 * Rnd()) + 1))
-                    If Mid(lbl81.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                        lbl82.Text = Mid(a(R), 2, 1)
-                        lbl83.Text = Mid(a(R), 3, 1)
-                        lbl84.Text = Mid(a(R), 4, 1)
-                        lbl85.Text = Mid(a(R), 5, 1)
-                        lbl86.Text = Mid(a(R), 6, 1)
-                        lbl87.Text = Mid(a(R), 7, 1)
-                        lbl88.Text = Mid(a(R), 8, 1)
-                        lbl89.Text = Mid(a(R), 9, 1)
-                        lbl90.Text = Mid(a(R), 10, 1)
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
+                    If Mid(lbl81.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                        lbl82.Text = Mid(words(wordIndex), 2, 1)
+                        lbl83.Text = Mid(words(wordIndex), 3, 1)
+                        lbl84.Text = Mid(words(wordIndex), 4, 1)
+                        lbl85.Text = Mid(words(wordIndex), 5, 1)
+                        lbl86.Text = Mid(words(wordIndex), 6, 1)
+                        lbl87.Text = Mid(words(wordIndex), 7, 1)
+                        lbl88.Text = Mid(words(wordIndex), 8, 1)
+                        lbl89.Text = Mid(words(wordIndex), 9, 1)
+                        lbl90.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     If lbl82.Text = "" Then Continue Do
                 End If
@@ -251,17 +251,17 @@ Partial Public Class Form1
             Loop
             Do
                 If Mid(txtWord.Text, 10, 1) <> "" Then
-                    R = CInt(Int((169 * Rnd()) + 1))
-                    If Mid(lbl91.Text, 1, 1) = Mid(a(R), 1, 1) Then
-                        lbl92.Text = Mid(a(R), 2, 1)
-                        lbl93.Text = Mid(a(R), 3, 1)
-                        lbl94.Text = Mid(a(R), 4, 1)
-                        lbl95.Text = Mid(a(R), 5, 1)
-                        lbl96.Text = Mid(a(R), 6, 1)
-                        lbl97.Text = Mid(a(R), 7, 1)
-                        lbl98.Text = Mid(a(R), 8, 1)
-                        lbl99.Text = Mid(a(R), 9, 1)
-                        lbl100.Text = Mid(a(R), 10, 1)
+                    wordIndex = CInt(Int((169 * Rnd()) + 1))
+                    If Mid(lbl91.Text, 1, 1) = Mid(words(wordIndex), 1, 1) Then
+                        lbl92.Text = Mid(words(wordIndex), 2, 1)
+                        lbl93.Text = Mid(words(wordIndex), 3, 1)
+                        lbl94.Text = Mid(words(wordIndex), 4, 1)
+                        lbl95.Text = Mid(words(wordIndex), 5, 1)
+                        lbl96.Text = Mid(words(wordIndex), 6, 1)
+                        lbl97.Text = Mid(words(wordIndex), 7, 1)
+                        lbl98.Text = Mid(words(wordIndex), 8, 1)
+                        lbl99.Text = Mid(words(wordIndex), 9, 1)
+                        lbl100.Text = Mid(words(wordIndex), 10, 1)
                     End If
                     If lbl92.Text = "" Then Continue Do
                 End If
